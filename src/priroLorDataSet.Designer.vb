@@ -4,6 +4,103 @@ Option Explicit On
 Partial Public Class priroLorDataSet
     Inherits Global.System.Data.DataSet
     
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    Private tablep39 As p39DataTable
+    
+    Private tableRazonS As RazonSDataTable
+    
+    Private tablep54 As p54DataTable
+    
+    Private tablep55 As p55DataTable
+    
+    Private tablep56 As p56DataTable
+    
+    Private tablep0 As p0DataTable
+    
+    Private tablep61 As p61DataTable
+    
+    Private tablep63 As p63DataTable
+    
+    Private tablep6465 As p6465DataTable
+    
+    Private tablep66 As p66DataTable
+    
+    Private tablep69 As p69DataTable
+    
+    Private tablep71 As p71DataTable
+    
+    Private tablep73 As p73DataTable
+    
+    Private tablep75 As p75DataTable
+    
+    Private tablep76 As p76DataTable
+    
+    Private tablep78 As p78DataTable
+    
+    Private tablep83 As p83DataTable
+    
+    Private tablep85 As p85DataTable
+    
+    Private tablep87 As p87DataTable
+    
+    Private tablep88 As p88DataTable
+    
+    Private tableP91 As P91DataTable
+    
+    Private tablep94 As p94DataTable
+    
+    Private tablep112 As p112DataTable
+    
+    Private tablep127 As p127DataTable
+    
+    Private tablep130 As p130DataTable
+    
+    Private tablep131 As p131DataTable
+    
+    Private tablep139 As p139DataTable
+    
+    Private tablep151 As p151DataTable
+    
+    Private tablep190 As p190DataTable
+    
+    Private tablep195 As p195DataTable
+    
+    Private tablep200 As p200DataTable
+    
+    Private tablep207 As p207DataTable
+    
+    Private tablep214 As p214DataTable
+    
+    Private tablep139bkp As p139bkpDataTable
+    
+    Private tablep75b As p75bDataTable
+    
+    Private tablep1301 As p1301DataTable
+    
+    Private tablep214d As p214dDataTable
+    
+    Private tablep169 As p169DataTable
+    
+    Private tablep170 As p170DataTable
+    
+    Private tablep175 As p175DataTable
+    
+    Private tablep175b As p175bDataTable
+    
+    Private tablep180 As p180DataTable
+    
+    Private tablep185 As p185DataTable
+    
+    Private tablep175c As p175cDataTable
+    
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -753,4 +850,795 @@ Partial Public Class priroLorDataSet
         Return false
     End Function
     
+    Partial Public Class p39DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p39"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class RazonSDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "RazonS"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p54DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p54"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p55DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p55"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p56DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p56"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p0DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p0"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p61DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p61"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p63DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p63"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p6465DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p6465"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p66DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p66"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p69DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p69"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p71DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p71"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p73DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p73"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p75DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p75"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p76DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p76"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p78DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p78"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p83DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p83"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p85DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p85"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p87DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p87"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p88DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p88"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class P91DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "P91"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p94DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p94"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p112DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p112"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p127DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p127"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p130DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p130"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p131DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p131"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p139DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p139"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p151DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p151"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p190DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p190"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p195DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p195"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p200DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p200"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p207DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p207"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p214DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p214"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p139bkpDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p139bkp"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p75bDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p75b"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p1301DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p1301"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p214dDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p214d"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p169DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p169"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p170DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p170"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p175DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p175"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p175bDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p175b"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p180DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p180"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p185DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p185"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
+    
+    Partial Public Class p175cDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p175c"
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Namespace = table.Namespace
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+    End Class
 End Class
